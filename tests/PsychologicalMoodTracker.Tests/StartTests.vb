@@ -1,0 +1,29 @@
+Public Class StartTests
+    Inherits ProgramTest
+
+    <Fact>
+    Public Sub StartOpensFrmMainMaximisedAndPanelsFollowResize()
+        ' Xvfb has no window manager to maximise a window, so the state is read before it opens.
+        Dim main As PsychologicalMoodTracker.frmMain = Forms.frmMain
+        Dim requestedState As FormWindowState = main.WindowState
+        Dim shown As Form = Nothing, toolsFit As Boolean, hostedSize As Drawing.Size
+        Dim check As New Timer() With {.Interval = 200}
+        AddHandler check.Tick, Sub()
+                                   check.Stop()
+                                   shown = Application.OpenForms(0)
+                                   main.btnToolbox.PerformClick()
+                                   main.Size = New Drawing.Size(900, 700)
+                                   toolsFit = main.pnlTools.Width = main.ClientSize.Width AndAlso main.ClientSize.Width < 900
+                                   hostedSize = Forms.frmToolbox.plMain.Size
+                                   main.Close()
+                               End Sub
+        check.Start()
+        GetType(PsychologicalMoodTracker.frmMain).Assembly.EntryPoint.Invoke(Nothing, {New String() {}})
+
+        Assert.Same(main, shown)
+        Assert.Equal(FormWindowState.Maximized, requestedState)
+        Assert.True(toolsFit)
+        Assert.Equal(main.pnlMain.Size, hostedSize)
+        Assert.Equal(New Drawing.Size(800, 600), main.MinimumSize)
+    End Sub
+End Class
