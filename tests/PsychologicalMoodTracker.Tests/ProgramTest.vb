@@ -57,6 +57,26 @@ Public MustInherit Class ProgramTest
         Return rows
     End Function
 
+    ''' <summary>Starts the program as its users do, runs the action once it is up, then closes what is left open.</summary>
+    Protected Sub RunProgram(ByVal whileRunning As Action)
+        Dim failure As Exception = Nothing
+        Dim tick As New Timer() With {.Interval = 200}
+        AddHandler tick.Tick, Sub()
+                                  tick.Stop()
+                                  Try
+                                      whileRunning()
+                                  Catch ex As Exception
+                                      failure = ex
+                                  End Try
+                                  For Each openForm In Application.OpenForms.Cast(Of Form)().ToList()
+                                      openForm.Close()
+                                  Next
+                              End Sub
+        tick.Start()
+        GetType(PsychologicalMoodTracker.frmMain).Assembly.EntryPoint.Invoke(Nothing, {New String() {}})
+        If failure IsNot Nothing Then Throw failure
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
         dialogCloser.Dispose()
         For Each defaultInstance In GetType(MyProject.MyForms).GetProperties()

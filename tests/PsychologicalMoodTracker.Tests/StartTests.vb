@@ -7,18 +7,13 @@ Public Class StartTests
         Dim main As PsychologicalMoodTracker.frmMain = Forms.frmMain
         Dim requestedState As FormWindowState = main.WindowState
         Dim shown As Form = Nothing, toolsFit As Boolean, hostedSize As Drawing.Size
-        Dim check As New Timer() With {.Interval = 200}
-        AddHandler check.Tick, Sub()
-                                   check.Stop()
-                                   shown = Application.OpenForms(0)
-                                   main.btnToolbox.PerformClick()
-                                   main.Size = New Drawing.Size(900, 700)
-                                   toolsFit = main.pnlTools.Width = main.ClientSize.Width AndAlso main.ClientSize.Width < 900
-                                   hostedSize = Forms.frmToolbox.plMain.Size
-                                   main.Close()
-                               End Sub
-        check.Start()
-        GetType(PsychologicalMoodTracker.frmMain).Assembly.EntryPoint.Invoke(Nothing, {New String() {}})
+        RunProgram(Sub()
+                       shown = Application.OpenForms(0)
+                       main.btnToolbox.PerformClick()
+                       main.Size = New Drawing.Size(900, 700)
+                       toolsFit = main.pnlTools.Width = main.ClientSize.Width AndAlso main.ClientSize.Width < 900
+                       hostedSize = Forms.frmToolbox.plMain.Size
+                   End Sub)
 
         Assert.Same(main, shown)
         Assert.Equal(FormWindowState.Maximized, requestedState)
