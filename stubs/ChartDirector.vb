@@ -207,15 +207,15 @@ Namespace Global.ChartDirector
                     Next
                 Next
 
+                Dim center As New StringFormat() With {.Alignment = StringAlignment.Center}
                 Dim slot As Single = plotArea.Width / Math.Max(1, x.Labels.Length)
                 For i As Integer = 0 To x.Labels.Length - 1
                     Dim tickX As Single = CSng(plotArea.Left + (i + 0.5 + x.TickOffset) * slot)
                     g.DrawLine(Pens.Black, tickX, plotArea.Bottom, tickX, plotArea.Bottom + 4)
                     If Not Double.IsNaN(x.Labels(i)) Then
-                        g.DrawString(x.Labels(i).ToString(), labelFont, Brushes.Black, New RectangleF(plotArea.Left + i * slot, plotArea.Bottom + 4, slot, labelFont.Height), New StringFormat() With {.Alignment = StringAlignment.Center})
+                        g.DrawString(x.Labels(i).ToString(), labelFont, Brushes.Black, New RectangleF(plotArea.Left + i * slot, plotArea.Bottom + 4, slot, labelFont.Height), center)
                     End If
                 Next
-                Dim center As New StringFormat() With {.Alignment = StringAlignment.Center}
                 g.DrawString(x.Title, labelFont, Brushes.Black, plotArea.Left + plotArea.Width \ 2, plotArea.Bottom + 8 + labelFont.Height, center)
                 g.TranslateTransform(plotArea.Left - 8 - labelFont.Height, plotArea.Top + plotArea.Height \ 2)
                 g.RotateTransform(-90)
