@@ -34,14 +34,12 @@ Public Class frmDailyScores
             Exit Sub
         End If
         'Declare Variables and display information in change between textboxes
-        Dim m8, m11, l2, a6, n12 As Integer
-        Dim total As Integer
+        Dim m8, m11, l2, a6, n12 As Double
+        Dim total As Double
         Dim strSQL As String
         Dim strConnection As String
 
 
-        ' Val returns a Double that is rounded into the Integer, so a score of 2.5 counts as 2 and
-        ' 3.5 as 4.
         m8 = Val(txtMorning8am.Text)
         m11 = Val(txtMorning11am.Text)
         l2 = Val(txtLunch2pm.Text)
@@ -95,6 +93,7 @@ Public Class frmDailyScores
         Catch ex As Exception
             ' The fields stay filled when the insert fails, so the same day can be added again.
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Oledb Error")
+            Con.Close()
         End Try
 
 

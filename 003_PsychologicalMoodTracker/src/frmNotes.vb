@@ -69,6 +69,10 @@ Public Class frmNotes
             ' the listed values from -5 to 12.
             cmd.Parameters.AddWithValue("fldScore", cmbScore.Text)
             cmd.ExecuteNonQuery()
+            ' The list is filled only when the Notes screen opens, so fill it again to show the new
+            ' note.
+            ListViewSearch.Items.Clear()
+            PopulateListViewFromAccess(ListViewSearch)
 
 
             TabPageDisplayNotes.Show()
@@ -87,6 +91,7 @@ Public Class frmNotes
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Oledb Error")
+            Conn.Close()
 
         End Try
 
@@ -102,7 +107,7 @@ Public Class frmNotes
 
         ' The branches are tried in order, so at most one search box drives a search. Earlier
         ' selections are not cleared, so new matches add to them.
-        If txtSearchThoughts.Text IsNot "" Then
+        If txtSearchThoughts.Text <> "" Then
             ListViewSearch.Focus()
 
             For x As Integer = 0 To ListViewSearch.Items.Count - 1
@@ -114,7 +119,7 @@ Public Class frmNotes
                 End If
             Next
 
-        ElseIf txtSearchEmotions.Text IsNot "" Then
+        ElseIf txtSearchEmotions.Text <> "" Then
             ListViewSearch.Focus()
 
             For x As Integer = 0 To ListViewSearch.Items.Count - 1
@@ -123,7 +128,7 @@ Public Class frmNotes
                 End If
             Next
 
-        ElseIf txtSearchPhysicalConsequences.Text IsNot "" Then
+        ElseIf txtSearchPhysicalConsequences.Text <> "" Then
             ListViewSearch.Focus()
 
             For x As Integer = 0 To ListViewSearch.Items.Count - 1
@@ -131,7 +136,7 @@ Public Class frmNotes
                     ListViewSearch.Items(x).Selected = True
                 End If
             Next
-        ElseIf txtSearchScore.Text IsNot "" Then
+        ElseIf txtSearchScore.Text <> "" Then
             ListViewSearch.Focus()
 
             For x As Integer = 0 To ListViewSearch.Items.Count - 1

@@ -51,6 +51,7 @@ Public Class NotesTests
 
         Assert.Equal(New Object() {day, time, "worried", "anxious", "tense", -2L}, Query("SELECT * FROM tblNotes").Single())
         Assert.Equal(0, notes.TabControl.SelectedIndex)
+        Assert.Equal({day, time, "worried", "anxious", "tense", "-2"}, Row(notes.ListViewSearch.Items.Cast(Of ListViewItem)().Single()))
         Assert.All({notes.txtThoughts.Text, notes.txtEmotions.Text, notes.txtPhysicalConsequences.Text, notes.cmbScore.Text}, Sub(text) Assert.Equal("", text))
         Assert.Equal({"Note Added to Database."}, Messages)
     End Sub

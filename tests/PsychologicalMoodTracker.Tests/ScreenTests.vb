@@ -8,7 +8,15 @@ Public Class ScreenTests
         main.btnPhoneCalls.PerformClick()
         Assert.Same(Forms.frmPhoneCalls.plMain, main.pnlMain.Controls.Cast(Of Control)().Single())
         main.btnQuizzes.PerformClick()
-        Assert.Same(Forms.frmQuizzes.plMain, main.pnlMain.Controls.Cast(Of Control)().Single())
+        Dim quizzes = Forms.frmQuizzes
+        Assert.Same(quizzes.plMain, main.pnlMain.Controls.Cast(Of Control)().Single())
+        ' One answer per question: answering another question keeps it, answering the same one replaces it.
+        Dim firstAnswers = {quizzes.RadioButton1, quizzes.RadioButton5, quizzes.RadioButton56, quizzes.RadioButton60}
+        Array.ForEach(firstAnswers, Sub(answer) answer.PerformClick())
+        Assert.All(firstAnswers, Sub(answer) Assert.True(answer.Checked, answer.Name))
+        quizzes.RadioButton2.PerformClick()
+        quizzes.RadioButton57.PerformClick()
+        Assert.Equal({False, True, False, True}, firstAnswers.Select(Function(answer) answer.Checked))
         main.btnToolbox.PerformClick()
         Assert.Same(Forms.frmToolbox.plMain, main.pnlMain.Controls.Cast(Of Control)().Single())
     End Sub
