@@ -41,7 +41,7 @@ Public Class frmAfternoon6pm
 
         'The data for the line chart
         Dim afternoon6pm() As Double = rstAfternoon6pm.getCol(0)
-        Dim Date1() As Double = rstDate.getCol(0)
+        Dim dblDate() As Double = rstDate.getCol(0)
 
         '************************* Plot chart *************************
         'Create a xychart object 1160 pixels wide by 625 pixels high
@@ -68,8 +68,6 @@ Public Class frmAfternoon6pm
         ' "Score" is the name shown in the legend box added above.
         lineLayer.addDataSet(afternoon6pm, &HFF0000, "Score")
         lineLayer.setBorderColor(ChartDirector.Chart.Transparent, ChartDirector.Chart.softLighting(4))
-
-        Dim dblDate() As Double = Date1
 
         ' Each date value labels the data point at the same position.
         MyXYChart.xAxis().setLabels(dblDate)

@@ -62,19 +62,19 @@ Public Class frmDailyScores
 
         'Insert the variable into the Database
         strSQL = "INSERT INTO tblComparison (fldDate,fldAverage,fldMorning8am,fldMorning11am,fldLunch2pm,fldAfternoon6pm,fldNight1159pm) values (?,?,?,?,?,?,?)"
-        Dim addPerson As New OleDb.OleDbCommand()
+        Dim addDay As OleDb.OleDbCommand
         Try
-            addPerson = New OleDb.OleDbCommand(strSQL, Con)
+            addDay = New OleDb.OleDbCommand(strSQL, Con)
             ' OLE DB binds the ? markers by position, not by name, so these parameters must stay
             ' in the same order as the column list.
-            addPerson.Parameters.AddWithValue("@fldDate", txtDate.Text)
-            addPerson.Parameters.AddWithValue("@fldAverage", txtAverage.Text)
-            addPerson.Parameters.AddWithValue("@fldMorning8am", txtMorning8am.Text)
-            addPerson.Parameters.AddWithValue("@fldMorning11am", txtMorning11am.Text)
-            addPerson.Parameters.AddWithValue("@fldLunch2pm", txtLunch2pm.Text)
-            addPerson.Parameters.AddWithValue("@fldAfternoon6pm", txtAfternoon6pm.Text)
-            addPerson.Parameters.AddWithValue("@fldNight1159pm", txtNight1159pm.Text)
-            addPerson.ExecuteNonQuery()
+            addDay.Parameters.AddWithValue("@fldDate", txtDate.Text)
+            addDay.Parameters.AddWithValue("@fldAverage", txtAverage.Text)
+            addDay.Parameters.AddWithValue("@fldMorning8am", txtMorning8am.Text)
+            addDay.Parameters.AddWithValue("@fldMorning11am", txtMorning11am.Text)
+            addDay.Parameters.AddWithValue("@fldLunch2pm", txtLunch2pm.Text)
+            addDay.Parameters.AddWithValue("@fldAfternoon6pm", txtAfternoon6pm.Text)
+            addDay.Parameters.AddWithValue("@fldNight1159pm", txtNight1159pm.Text)
+            addDay.ExecuteNonQuery()
             MsgBox("Day Added to Database")
             Con.Close()
 

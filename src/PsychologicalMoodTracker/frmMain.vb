@@ -48,7 +48,7 @@ Public Class frmMain
             ' Each hosted panel is stretched to fill pnlMain and pinned to its top-left corner on
             ' every resize.
             comp.Size = pnlMain.Size
-            comp.Location = New System.Drawing.Size(0, 0)
+            comp.Location = New System.Drawing.Point(0, 0)
         Next
 
     End Sub

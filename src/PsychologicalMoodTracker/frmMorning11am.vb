@@ -77,9 +77,8 @@ Public Class frmMorning11am
 
 		'use the data table to provide the x-axis labels. the x-axis labels will be at the
 		'middle of each horizontal grid line.
-		Dim labels() As Double = arrDates
 		' Labels attach to points by index, so arrDates must match arrScores in length and order.
-		c.xAxis().setLabels(labels)
+		c.xAxis().setLabels(arrDates)
 		' Ticks sit half a step off the labels: with dates at positions 0, 1, 2 the ticks fall at
 		' 0.5, 1.5, 2.5.
 		c.xAxis().setTickOffset(0.5)

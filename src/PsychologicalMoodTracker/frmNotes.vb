@@ -1,4 +1,4 @@
-Imports System.Data.Oledb
+Imports System.Data.OleDb
 Public Class frmNotes
 
     Private Sub frmNotes_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -43,18 +43,16 @@ Public Class frmNotes
             Exit Sub
         End If
 
-        Dim ConnetionString As String
+        Dim ConnectionString As String
         Dim Conn As OleDbConnection
         Dim SQL As String
         Dim cmd As OleDbCommand
 
-        ConnetionString = "Provider=Microsoft.JET.OLEDB.4.0;Data Source=|DataDirectory|\PsychologicalStateTracker.mdb"
-        Conn = New OleDbConnection(ConnetionString)
+        ConnectionString = "Provider=Microsoft.JET.OLEDB.4.0;Data Source=|DataDirectory|\PsychologicalStateTracker.mdb"
+        Conn = New OleDbConnection(ConnectionString)
         Conn.Open()
 
         SQL = "INSERT INTO tblNotes (fldDate,fldTime,fldThoughts,fldEmotions,fldPhysicalConsequences,fldScore) values (?,?,?,?,?,?)"
-
-        cmd = New OleDbCommand
 
         Try
             cmd = New OleDbCommand(SQL, Conn)
