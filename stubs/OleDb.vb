@@ -96,9 +96,6 @@ Namespace Global.System.Data.OleDb
         Private ReadOnly sqlite As New SqliteCommand()
         Private oleDbConnection As IDbConnection
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(ByVal cmdText As String, ByVal connection As OleDbConnection)
             CommandText = cmdText
             Me.Connection = connection
